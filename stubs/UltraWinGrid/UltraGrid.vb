@@ -96,6 +96,18 @@ Namespace Infragistics.Win.UltraWinGrid
         Public ReadOnly Property SummaryValues As New List(Of SummaryValue)
     End Class
 
+    ' The grid of the bound rows. Mono's DataView tells of a new row a second time as the row's edit ends, and
+    ' Mono's DataGridView fails when told so while it moves to another row: a new row's edit is ended first.
+    Friend Class BoundGridView
+        Inherits DataGridView
+
+        Protected Overrides Function SetCurrentCellAddressCore(columnIndex As Integer, rowIndex As Integer, setAnchorCellAddress As Boolean, validateCurrentCell As Boolean, throughMouseClick As Boolean) As Boolean
+            Dim item = TryCast(CurrentRow?.DataBoundItem, DataRowView)
+            If item IsNot Nothing AndAlso item.IsNew AndAlso rowIndex <> CurrentRow.Index Then BindingContext(DataSource).EndCurrentEdit()
+            Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+        End Function
+    End Class
+
     ' The row on top where a new row is typed: Enter, or leaving it, adds the row to the bound list.
     ' (Mono's DataGridView mishandles its own row for new items on a bound list, so that row is not used.)
     Friend Class AddRowView
@@ -119,7 +131,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Inherits Control
         Implements ISupportInitialize
 
-        Private ReadOnly grid As New DataGridView With {.Dock = DockStyle.Fill, .AutoGenerateColumns = False, .AllowUserToAddRows = False, .ColumnHeadersVisible = False}
+        Private WithEvents grid As New BoundGridView With {.Dock = DockStyle.Fill, .AutoGenerateColumns = False, .AllowUserToAddRows = False, .ColumnHeadersVisible = False}
         Private WithEvents addRow As New AddRowView With {.Dock = DockStyle.Top, .AllowUserToAddRows = False, .ScrollBars = ScrollBars.None}
         Private ReadOnly summaryLabel As New Label With {.Dock = DockStyle.Bottom}
         Private initializing As Boolean
@@ -132,6 +144,15 @@ Namespace Infragistics.Win.UltraWinGrid
         Public ReadOnly Property Rows As New RowsCollection
 
         Public Sub New()
+            ' Under Mono a click moves no focus between the two grids by itself.
+            AddHandler grid.MouseDown, Sub() grid.Focus()
+            AddHandler addRow.MouseDown, Sub() addRow.Focus()
+            AddHandler grid.EditingControlShowing,
+                Sub(sender, e)
+                    RemoveHandler e.Control.KeyUp, AddressOf CommitTyped
+                    AddHandler e.Control.KeyUp, AddressOf CommitTyped
+                End Sub
+            AddHandler grid.DataError, AddressOf TellDataError
             Controls.Add(grid)
             Controls.Add(addRow)
             Controls.Add(summaryLabel)
@@ -190,14 +211,39 @@ Namespace Infragistics.Win.UltraWinGrid
             addRow.Height = addRow.ColumnHeadersHeight + addRow.RowTemplate.Height + 3
             addRow.Visible = DisplayLayout.Override.AllowAddNew <> 0
             grid.DataSource = _dataSource
+            ' Mono's grid writes the edit of a cell whose row is deleted into the row that takes its place.
+            Dim table = TryCast(TryCast(_dataSource, BindingSource)?.List, DataView)?.Table
+            If table IsNot Nothing Then AddHandler table.RowDeleting, Sub() If grid.IsCurrentCellInEditMode Then grid.CancelEdit()
             ComputeSummaries(False)
+        End Sub
+
+        ' Mono's Form.Validate does not end a cell's edit, so Save would miss what is being typed: each change
+        ' goes to the bound row, held in the row's edit, as it is typed; a value that the row refuses yet is told
+        ' only when the cell's edit ends. Ending the cell's edit ends a saved row's edit, as Mono's grid does;
+        ' a new row's edit ends as the row is left.
+        Private committingTyped As Boolean
+
+        Private Sub CommitTyped(sender As Object, e As EventArgs)
+            TryCast(grid.CurrentRow?.DataBoundItem, IEditableObject)?.BeginEdit()
+            committingTyped = True
+            grid.CommitEdit(DataGridViewDataErrorContexts.Commit)
+            committingTyped = False
+        End Sub
+
+        Private Sub EndRowEdit(sender As Object, e As DataGridViewCellEventArgs) Handles grid.CellEndEdit
+            Dim item = grid.Rows(e.RowIndex).DataBoundItem
+            If Not (TypeOf item Is DataRowView AndAlso DirectCast(item, DataRowView).IsNew) Then TryCast(item, IEditableObject)?.EndEdit()
+        End Sub
+
+        Private Sub TellDataError(sender As Object, e As DataGridViewDataErrorEventArgs)
+            If Not committingTyped Then MessageBox.Show(e.Exception.Message)
         End Sub
 
         ' What was typed in the add row becomes a new row of the bound list; a value the list refuses is told
         ' and the add row keeps what was typed.
         Private Sub AddTypedRow(sender As Object, e As EventArgs) Handles addRow.RowEntered
-            addRow.EndEdit()
-            Dim cells = addRow.Rows(0).Cells.Cast(Of DataGridViewCell)().Where(Function(c) c.Value IsNot Nothing AndAlso Not IsDBNull(c.Value)).ToList()
+            If addRow.IsCurrentCellInEditMode Then addRow.EndEdit()
+            Dim cells = addRow.Rows(0).Cells.Cast(Of DataGridViewCell)().Where(Function(c) Convert.ToString(c.Value) <> "").ToList()
             If cells.Count = 0 OrElse boundList Is Nothing Then Return
             Dim properties = ListBindingHelper.GetListItemProperties(boundList)
             Dim item = boundList.AddNew()
