@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ' Each test runs Form1 as summaries.exe does, on a database of its own: a new dbtest.db in an empty
 ' folder that becomes the working folder, as the connection setting names dbtest.db in it.
 Module Students
@@ -12,7 +10,7 @@ Module Students
         summaries.My.Settings("dbtestConnectionString") = section.Settings.Get("dbtestConnectionString").Value.ValueXml.InnerText
     End Sub
 
-    Function NewDatabase(ParamArray students As Object()()) As String
+    Sub NewDatabase(ParamArray students As Object()())
         Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
         IO.Directory.CreateDirectory(folder)
         Environment.CurrentDirectory = folder
@@ -21,8 +19,7 @@ Module Students
         For Each student In students
             Execute("INSERT INTO student (firstname, lastname, age) VALUES (?, ?, ?)", student)
         Next
-        Return folder
-    End Function
+    End Sub
 
     Sub Execute(sql As String, ParamArray values As Object())
         Using connection As New OdbcConnection("Driver=SQLite3;Database=dbtest.db"), command As New OdbcCommand(sql, connection)
@@ -69,7 +66,7 @@ Module Students
             AddHandler timer.Tick,
                 Sub()
                     For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
-                        texts.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)))
+                        texts.Add(CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)))
                         box.Close()
                     Next
                 End Sub
